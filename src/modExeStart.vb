@@ -90,4 +90,42 @@ Module modExeStart
         End If
 		
 	End Function
+	
+	''' <summary>
+	''' Asks for the registered e-mail address and the key. A pair that GoodPWD accepts is stored in
+	''' the Startup section, where ValidPWD reads it at the next start, and the result is True.
+	''' Cancel or an empty answer stores nothing; a refused key is told with a message.
+	''' </summary>
+	Public Function Upgrade(ByRef ProgName As String, ByRef ProgID As String) As Boolean
+		'***********************************************************
+		
+		Dim Usr As String
+		Dim Passwd As String
+		Dim Accepted As Boolean
+		
+		Const INI As String = "Startup"
+		
+		Upgrade = False
+		
+		Usr = InputBox("Registered e-mail address:", ProgName)
+		If Usr = "" Then Exit Function
+		Passwd = InputBox("Key:", ProgName)
+		If Passwd = "" Then Exit Function
+		
+		' GoodPWD throws on an address it can't read, such as one without "@".
+		Try
+			Accepted = GoodPWD(Usr, ProgID, Passwd)
+		Catch
+			Accepted = False
+		End Try
+		If Not Accepted Then
+			MsgBox("The key is not valid.", MsgBoxStyle.Exclamation, ProgName)
+			Exit Function
+		End If
+		
+		SaveSetting(ProgName, INI, "User", Usr)
+		SaveSetting(ProgName, INI, "Password", Passwd)
+		Upgrade = True
+		
+	End Function
 End Module
