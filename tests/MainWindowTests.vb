@@ -1,0 +1,124 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the main window as a user does: a field is filled, then left. 3D begins behind the
+''' licence, by checking optDimension(1) as FormInit does after a valid key.
+''' </summary>
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly Form As New frmVectorMath()
+
+    Public Sub New()
+        Form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Dispose()
+    End Sub
+
+    Private Sub Type(ByVal Index As Short, ParamArray Values() As String)
+        For Each Value As String In Values
+            Form.txtCoord(Index).Text = Value
+            GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form.txtCoord(Index), {EventArgs.Empty})
+            Index = Index + 1
+        Next
+    End Sub
+
+    Private Sub Unlock3D()
+        Form.optDimension(1).Enabled = True
+        Form.optDimension(1).Checked = True
+    End Sub
+
+    Private Function Coords(ParamArray Indexes() As Short) As String()
+        Return Indexes.Select(Function(I) Form.txtCoord(I).Text).ToArray()
+    End Function
+
+    Private Function Results(ParamArray Indexes() As Short) As String()
+        Return Indexes.Select(Function(I) Form.txtMath(I).Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StartsUnlicensedIn2D()
+        Assert.Equal("Vector Math", Form.Text)
+        Assert.True(Form.cmdUpgrd.Visible)
+        Assert.False(Form.optDimension(1).Enabled)
+        Assert.True(Form.optDimension(0).Checked)
+        Assert.False(Form.txtCoord(2).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CartesianEntryFillsTheOtherSystemsAndIsBold()
+        Type(0, "3", "4")
+        Assert.Equal({"5.000", "53.13", "5.000", "53.13"}, Coords(3, 4, 6, 7))
+        Assert.True(Form.txtCoord(0).Font.Bold)
+        Assert.False(Form.txtCoord(3).Font.Bold)
+    End Sub
+
+    <Fact>
+    Public Sub CylindricalEntryFillsTheOtherSystems()
+        Type(12, "5", "30")
+        Assert.Equal({"4.330", "2.500", "5.000", "30.00"}, Coords(9, 10, 15, 16))
+        Assert.True(Form.txtCoord(12).Font.Bold)
+    End Sub
+
+    <Fact>
+    Public Sub SphericalEntryFillsTheOtherSystemsIn3D()
+        Unlock3D()
+        Type(6, "6", "0", "60")
+        Assert.Equal({"5.196", "0.0000", "3.000", "5.196", "3.000"}, Coords(0, 1, 2, 3, 5))
+    End Sub
+
+    <Fact>
+    Public Sub VectorMathOfAAndBIn2D()
+        Type(0, "3", "4")
+        Type(9, "1", "2")
+        Assert.Equal({"4.000", "6.000", "7.211", "56.31", "10.30", "11.00"}, Results(0, 1, 3, 4, 18, 19))
+    End Sub
+
+    <Fact>
+    Public Sub VectorMathOfAAndBIn3DIncludesTheCrossProduct()
+        Unlock3D()
+        Type(0, "1", "2", "3")
+        Type(9, "4", "5", "6")
+        Assert.Equal({"5.000", "7.000", "9.000", "32.00"}, Results(0, 1, 2, 19))
+        Assert.Equal({"-3.000", "6.000", "-3.000"}, Results(9, 10, 11))
+    End Sub
+
+    <Fact>
+    Public Sub AngleUnitConvertsShownAnglesAndLaterResults()
+        Type(0, "3", "4")
+        Form.optAng(1).Checked = True
+        Assert.Equal(0.9273, CDbl(Form.txtCoord(4).Text), 3)
+        Type(9, "1", "2")
+        Assert.Equal("0.1797", Form.txtMath(18).Text)
+    End Sub
+
+    <Fact>
+    Public Sub DimensionSwitchShowsTheThirdComponentAndClearsTheResults()
+        Type(0, "3", "4")
+        Type(9, "1", "2")
+        Unlock3D()
+        Assert.True(Form.txtCoord(2).Visible)
+        Assert.True(Form.txtMath(9).Visible)
+        Assert.All(Results(0, 1, 3, 18, 19), Sub(Text) Assert.Equal("", Text))
+        Form.optDimension(0).Checked = True
+        Assert.False(Form.txtCoord(2).Visible)
+        Assert.False(Form.txtMath(9).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ErasingAFieldClearsThatVectorAndTheResults()
+        Type(0, "3", "4")
+        Type(9, "1", "2")
+        Type(0, "")
+        Assert.All(Coords(0, 1, 3, 4, 6, 7), Sub(Text) Assert.Equal("", Text))
+        Assert.All(Results(0, 1, 18, 19), Sub(Text) Assert.Equal("", Text))
+        Assert.Equal({"1", "2"}, Coords(9, 10))
+    End Sub
+
+End Class
