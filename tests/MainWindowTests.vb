@@ -5,8 +5,9 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the main window as a user does: a field is filled, then left. 3D begins behind the
-''' licence, by checking optDimension(1) as FormInit does after a valid key.
+''' Drives the main window as a user does: a field is filled, then left; a button is clicked and
+''' the windows it opens are answered. 3D begins behind the licence, by checking optDimension(1)
+''' as FormInit does after a valid key. No test makes a key or stores a licence.
 ''' </summary>
 Public Class MainWindowTests
     Implements IDisposable
@@ -40,6 +41,39 @@ Public Class MainWindowTests
 
     Private Function Results(ParamArray Indexes() As Short) As String()
         Return Indexes.Select(Function(I) Form.txtMath(I).Text).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Clicks Upgrade and answers the windows it opens: each input box with the next answer
+    ''' (Nothing cancels it), each message box with OK. Returns how many message boxes came.
+    ''' </summary>
+    Private Function ClickUpgrade(ParamArray Answers() As String) As Integer
+        Dim Asked, Messages As Integer
+        Dim Answerer As New Timer With {.Interval = 100}
+        AddHandler Answerer.Tick,
+            Sub()
+                For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(F) F.Visible AndAlso F IsNot Form).ToList()
+                    Dim Box As TextBox = Dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
+                    If Box Is Nothing Then
+                        Messages += 1
+                    ElseIf Answers(Asked) Is Nothing Then
+                        Asked += 1
+                        Dialog.Close()
+                        Continue For
+                    Else
+                        Box.Text = Answers(Asked)
+                        Asked += 1
+                    End If
+                    Dialog.Controls.OfType(Of Button)().First(Function(B) B.Text = "OK").PerformClick()
+                Next
+            End Sub
+        Answerer.Start()
+        Try
+            Form.cmdUpgrd.PerformClick()
+        Finally
+            Answerer.Dispose()
+        End Try
+        Return Messages
     End Function
 
     <Fact>
@@ -119,6 +153,36 @@ Public Class MainWindowTests
         Assert.All(Coords(0, 1, 3, 4, 6, 7), Sub(Text) Assert.Equal("", Text))
         Assert.All(Results(0, 1, 18, 19), Sub(Text) Assert.Equal("", Text))
         Assert.Equal({"1", "2"}, Coords(9, 10))
+    End Sub
+
+    <Fact>
+    Public Sub InfoOpensBothTabsWithText()
+        Form.cmdInfo.PerformClick()
+        Dim Info As frmVectInfo = frmVectInfo.DefInstance
+        Try
+            Assert.True(Info.Visible)
+            Assert.Equal("Information and Instructions", Info.Text)
+            Assert.Contains("A×B", Info.RichTextBox2.Text)
+            Assert.Contains("Upgrade", Info.RichTextBox1.Text)
+        Finally
+            Info.Close()
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData("someone@example.com", "XXXXXX", 1)>
+    <InlineData("someone.example.com", "XXXXXX", 1)>
+    <InlineData(Nothing, Nothing, 0)>
+    Public Sub UpgradeRefusesAMadeUpKeyAndStoresNothing(ByVal EMail As String, ByVal Key As String, ByVal Messages As Integer)
+        Try
+            Assert.Equal(Messages, ClickUpgrade(EMail, Key))
+            Assert.Equal("NONE", GetSetting("VectorMath", "Startup", "User", "NONE"))
+            Assert.Equal("NONE", GetSetting("VectorMath", "Startup", "Password", "NONE"))
+            Assert.False(Form.optDimension(1).Enabled)
+            Assert.True(Form.cmdUpgrd.Visible)
+        Finally
+            If GetSetting("VectorMath", "Startup", "User", "NONE") <> "NONE" Then DeleteSetting("VectorMath")
+        End Try
     End Sub
 
 End Class
