@@ -85,14 +85,13 @@ Partial Friend Class frmVectorMath
 		VectM = CDbl(txtCoord(0).Text) * CDbl(txtCoord(9).Text) + CDbl(txtCoord(1).Text) * CDbl(txtCoord(10).Text)
 		If Dim3 Then VectM = VectM + CDbl(txtCoord(2).Text) * CDbl(txtCoord(11).Text)
 		
-		' This compares the signed value, so any negative product gets four decimal places.
-		If VectM > 1000 Then
+		If Math.Abs(VectM) > 1000 Then
 			txtMath(19).Text = VB6.Format(VectM, "0")
-		ElseIf VectM > 100 Then 
+		ElseIf Math.Abs(VectM) > 100 Then 
 			txtMath(19).Text = VB6.Format(VectM, "0.0")
-		ElseIf VectM > 10 Then 
+		ElseIf Math.Abs(VectM) > 10 Then 
 			txtMath(19).Text = VB6.Format(VectM, "0.00")
-		ElseIf VectM > 1 Then 
+		ElseIf Math.Abs(VectM) > 1 Then 
 			txtMath(19).Text = VB6.Format(VectM, "0.000")
 		Else
 			txtMath(19).Text = VB6.Format(VectM, "0.0000")
@@ -100,10 +99,12 @@ Partial Friend Class frmVectorMath
 		
 		' The cosine of the angle is A.B divided by the two lengths.
 		UnitV = VectM / CDbl(txtCoord(6).Text) / CDbl(txtCoord(15).Text)
-		' A value at or above 1, which rounding can produce, would make Sqrt(1 - UnitV ^ 2)
-		' invalid, so it counts as a zero angle.
+		' A value at or beyond 1 or -1, which rounding can produce, would make Sqrt(1 - UnitV ^ 2)
+		' invalid, so it counts as a zero or a straight angle.
 		If UnitV >= 1 Then
 			VecAngle = 0
+		ElseIf UnitV <= -1 Then
+			VecAngle = PI
 		Else
 			' This is arccos written with Atan, and 2 * Atan(1) is pi/2. UnitV = 0 gives pi/2.
 			VecAngle = Math.Atan(-UnitV / Math.Sqrt(1 - UnitV ^ 2)) + 2 * Math.Atan(1)
@@ -223,6 +224,7 @@ Partial Friend Class frmVectorMath
 		For I = 0 To 19
 			txtMath(I).Text = ""
 		Next 
+		VectorM = False
 		
 	End Sub
 End Class

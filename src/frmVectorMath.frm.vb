@@ -120,7 +120,7 @@ Partial Friend Class frmVectorMath
                 For Idx As Integer = 1 To 3
                     Box = Choose(Idx, 4, 7, 8)
                     txtCoord(Box).Text = ModAng(txtCoord(Box).Text, Index)
-                    If VectorB = True Then
+                    If VectorM = True Then
                         txtMath(Box).Text = ModAng(txtMath(Box).Text, Index)
                     End If
                 Next Idx
@@ -132,11 +132,12 @@ Partial Friend Class frmVectorMath
                 For Idx As Integer = 1 To 3
                     Box = Choose(Idx, 13, 16, 17)
                     txtCoord(Box).Text = ModAng(txtCoord(Box).Text, Index)
-                    If VectorA And Dim3 Then
+                    If VectorM And Dim3 Then
                         txtMath(Box).Text = ModAng(txtMath(Box).Text, Index)
                     End If
                 Next Idx
             End If
+            If VectorM = True Then txtMath(18).Text = ModAng(txtMath(18).Text, Index)
 
             ' AngType changes only after the conversions, because ModAng reads it as the unit
             ' being converted from.
@@ -416,9 +417,10 @@ L1:
         'calculate angle
 
         If VOrig(0) = 0 Then
-            Angle = PI / 2
+            Angle = IIf(VOrig(1) < 0, -PI / 2, PI / 2)
         Else
-            ' Atan only returns values between -90 and 90 degrees; x = 0 is taken as 90 degrees.
+            ' Atan only returns values between -90 and 90 degrees; x = 0 is taken as 90 degrees,
+            ' or -90 below the x axis.
             Angle = Math.Atan(VOrig(1) / VOrig(0))
         End If
         ' Moves the angle into the left half plane. x = -1, y = 1: Atan gives -45, so 180 - 45 =
@@ -572,6 +574,8 @@ L1:
             Angle1 = VOrig(1)
             Angle2 = VOrig(2)
         End If
+        ' In 2D the hidden polar angle field holds 0, but the vector lies in the plane.
+        If Dim3 = False Then Angle2 = PI / 2
 
         'X & Y&Z
 

@@ -156,6 +156,50 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub VectorOnTheNegativeYAxisIsAtMinus90Degrees()
+        Type(0, "0", "-3")
+        Assert.Equal({"3.000", "-90.00"}, Coords(3, 4))
+    End Sub
+
+    <Fact>
+    Public Sub SphericalEntryIn2DTakesThePolarAngleAsARightAngle()
+        Type(6, "5", "30")
+        Assert.Equal({"4.330", "2.500", "5.000", "30.00"}, Coords(0, 1, 3, 4))
+    End Sub
+
+    <Fact>
+    Public Sub NegativeScalarProductTakesItsDigitsByMagnitude()
+        Type(0, "30", "40")
+        Type(9, "-30", "-50")
+        Assert.Equal("-2900", Form.txtMath(19).Text)
+    End Sub
+
+    <Fact>
+    Public Sub OppositeVectorsAreAt180Degrees()
+        Type(0, "1", "1")
+        Type(9, "-1", "-1")
+        Assert.Equal("180.00", Form.txtMath(18).Text)
+    End Sub
+
+    <Fact>
+    Public Sub AngleUnitConvertsTheAngleBetweenAAndB()
+        Type(0, "30", "40")
+        Type(9, "-30", "-50")
+        Form.optAng(1).Checked = True
+        Assert.Equal(3.0385, CDbl(Form.txtMath(18).Text), 3)
+    End Sub
+
+    <Fact>
+    Public Sub AngleUnitSwitchAfterResultsWereClearedLeavesThemEmpty()
+        Type(0, "3", "4")
+        Type(9, "1", "2")
+        Unlock3D()
+        Form.optAng(2).Checked = True
+        Assert.All(Results(4, 7, 8, 18), Sub(Text) Assert.Equal("", Text))
+        Assert.Equal(59.03, CDbl(Form.txtCoord(4).Text), 2)
+    End Sub
+
+    <Fact>
     Public Sub InfoOpensBothTabsWithText()
         Form.cmdInfo.PerformClick()
         Dim Info As frmVectInfo = frmVectInfo.DefInstance
