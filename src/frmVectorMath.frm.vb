@@ -256,14 +256,15 @@ Partial Friend Class frmVectorMath
 		'Enter following values zero if entry-field is empty
 		'
 		If Dim3 = False Then
-			' In 2D the hidden third field is forced to 0 so that CSng gets a number. Nothing
-			' converts until both visible fields of the triple are filled.
+			' In 2D the hidden third field is filled so that CSng gets a number: z and H are 0, and
+			' the polar angle of a vector in the plane is a right angle in the current unit.
+			' Nothing converts until both visible fields of the triple are filled.
 			If Index = 0 Or Index = 3 Or Index = 6 Or Index = 9 Or Index = 12 Or Index = 15 Then
                 If txtCoord(Index + 1).Text = "" Then Exit Sub
-                txtCoord(Index + 2).Text = 0
+                txtCoord(Index + 2).Text = IIf(Index Mod 9 = 6, Choose(AngType + 1, 90, PI / 2, 100), 0)
             ElseIf Index = 1 Or Index = 4 Or Index = 7 Or Index = 10 Or Index = 13 Or Index = 16 Then
 				If txtCoord(Index - 1).Text = "" Then Exit Sub
-				txtCoord(Index + 1).Text = 0
+				txtCoord(Index + 1).Text = IIf(Index Mod 9 = 7, Choose(AngType + 1, 90, PI / 2, 100), 0)
             ElseIf Index = 2 Or Index = 5 Or Index = 8 Or Index = 11 Or Index = 14 Or Index = 17 Then
             End If
         Else
@@ -542,6 +543,9 @@ L1:
             If VOrig(2) = 0 Then
                 Angle = PI / 2
             End If
+        Else
+            ' In 2D the vector lies in the plane.
+            Angle = PI / 2
         End If
         'unit-conversion
         If AngType = 0 Then
@@ -574,8 +578,6 @@ L1:
             Angle1 = VOrig(1)
             Angle2 = VOrig(2)
         End If
-        ' In 2D the hidden polar angle field holds 0, but the vector lies in the plane.
-        If Dim3 = False Then Angle2 = PI / 2
 
         'X & Y&Z
 

@@ -168,6 +168,16 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub VectorsTypedIn2DInCylindricalOrSphericalLieInThePlaneAfterTheSwitchTo3D()
+        Form.optAng(1).Checked = True
+        Type(3, "2", "0.5")
+        Type(15, "2", "0.5")
+        Unlock3D()
+        Assert.Equal(1.571, CDbl(Form.txtCoord(8).Text), 3)
+        Assert.Equal(1.571, CDbl(Form.txtCoord(17).Text), 3)
+    End Sub
+
+    <Fact>
     Public Sub NegativeScalarProductTakesItsDigitsByMagnitude()
         Type(0, "30", "40")
         Type(9, "-30", "-50")
