@@ -528,23 +528,18 @@ L1:
         VConv(3) = Math.Sqrt(VOrig(0) ^ 2 + VOrig(2) ^ 2)
         VConv(4) = VOrig(1)
 
-        If Dim3 = True Then
+        'calculate angle in 3-dimension
+        If VOrig(2) > 0 Then
+            ' Polar angle from the z axis. Planar modulus 1, z = 1 gives 45 degrees.
+            Angle = Math.Atan(VOrig(0) / VOrig(2))
+        End If
 
-            'calculate angle in 3-dimension
-            If VOrig(2) > 0 Then
-                ' Polar angle from the z axis. Planar modulus 1, z = 1 gives 45 degrees.
-                Angle = Math.Atan(VOrig(0) / VOrig(2))
-            End If
+        If VOrig(2) < 0 Then
+            Angle = PI + Math.Atan(VOrig(0) / VOrig(2))
+        End If
 
-            If VOrig(2) < 0 Then
-                Angle = PI + Math.Atan(VOrig(0) / VOrig(2))
-            End If
-
-            If VOrig(2) = 0 Then
-                Angle = PI / 2
-            End If
-        Else
-            ' In 2D the vector lies in the plane.
+        ' In 2D field 5 holds 0 as well: the vector lies in the plane.
+        If VOrig(2) = 0 Then
             Angle = PI / 2
         End If
         'unit-conversion
