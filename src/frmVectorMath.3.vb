@@ -44,7 +44,8 @@ Partial Friend Class frmVectorMath
 			txtMath(1).Text = VB6.Format(VectL(1), "0.0000")
 		End If
 		
-		' In 2D, or when either z box is empty, the z sum is 0 and txtMath(2) keeps its old text.
+		' In 2D, or when either z box is empty, the z sum is 0 and txtMath(2) keeps its old text;
+		' A.B then leaves z out and A x B is not computed.
 		If Not (Dim3 = True) Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then
 			VectL(2) = 0
 		Else
@@ -83,7 +84,7 @@ Partial Friend Class frmVectorMath
 		' calc Scalar Product
 		
 		VectM = CDbl(txtCoord(0).Text) * CDbl(txtCoord(9).Text) + CDbl(txtCoord(1).Text) * CDbl(txtCoord(10).Text)
-		If Dim3 Then VectM = VectM + CDbl(txtCoord(2).Text) * CDbl(txtCoord(11).Text)
+		If Dim3 And txtCoord(2).Text <> "" And txtCoord(11).Text <> "" Then VectM = VectM + CDbl(txtCoord(2).Text) * CDbl(txtCoord(11).Text)
 		
 		If Math.Abs(VectM) > 1000 Then
 			txtMath(19).Text = VB6.Format(VectM, "0")
@@ -121,7 +122,7 @@ Partial Friend Class frmVectorMath
 		' This is set before the 3D-only part, so 2D results also set it.
 		VectorM = True
 		
-		If Dim3 = False Then Exit Sub
+		If Dim3 = False Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then Exit Sub
 		
 		' Cross product A x B goes to txtMath 9 to 11, reusing VectL.
 		VectL(0) = CDbl(txtCoord(1).Text) * CDbl(txtCoord(11).Text) - CDbl(txtCoord(2).Text) * CDbl(txtCoord(10).Text)
