@@ -46,7 +46,7 @@ Partial Friend Class frmVectorMath
 		
 		' In 2D, or when either z box is empty, the z sum is 0 and txtMath(2) keeps its old text;
 		' A.B then leaves z out and A x B is not computed.
-		If Not (Dim3 = True) Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then
+		If Dim3 = False Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then
 			VectL(2) = 0
 		Else
 			VectL(2) = CDbl(txtCoord(2).Text) + CDbl(txtCoord(11).Text)
