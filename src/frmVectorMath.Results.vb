@@ -15,6 +15,7 @@ Partial Friend Class frmVectorMath
 		Dim VectM As Double
 		Dim VectL(2) As Double
 		Dim VectS(5) As Double
+		Dim UseZ As Boolean
 		
 		VectL(0) = CDbl(txtCoord(0).Text) + CDbl(txtCoord(9).Text)
 		' Decimal places shrink as the value grows, keeping results a similar width. For example,
@@ -46,7 +47,8 @@ Partial Friend Class frmVectorMath
 		
 		' In 2D, or when either z box is empty, the z sum is 0 and txtMath(2) keeps its old text;
 		' A.B then leaves z out and A x B is not computed.
-		If Dim3 = False Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then
+		UseZ = Dim3 And txtCoord(2).Text <> "" And txtCoord(11).Text <> ""
+		If Not UseZ Then
 			VectL(2) = 0
 		Else
 			VectL(2) = CDbl(txtCoord(2).Text) + CDbl(txtCoord(11).Text)
@@ -84,7 +86,7 @@ Partial Friend Class frmVectorMath
 		' calc Scalar Product
 		
 		VectM = CDbl(txtCoord(0).Text) * CDbl(txtCoord(9).Text) + CDbl(txtCoord(1).Text) * CDbl(txtCoord(10).Text)
-		If Dim3 And txtCoord(2).Text <> "" And txtCoord(11).Text <> "" Then VectM = VectM + CDbl(txtCoord(2).Text) * CDbl(txtCoord(11).Text)
+		If UseZ Then VectM = VectM + CDbl(txtCoord(2).Text) * CDbl(txtCoord(11).Text)
 		
 		If Math.Abs(VectM) > 1000 Then
 			txtMath(19).Text = VB6.Format(VectM, "0")
@@ -122,7 +124,7 @@ Partial Friend Class frmVectorMath
 		' This is set before the 3D-only part, so 2D results also set it.
 		VectorM = True
 		
-		If Dim3 = False Or txtCoord(2).Text = "" Or txtCoord(11).Text = "" Then Exit Sub
+		If Not UseZ Then Exit Sub
 		
 		' Cross product A x B goes to txtMath 9 to 11, reusing VectL.
 		VectL(0) = CDbl(txtCoord(1).Text) * CDbl(txtCoord(11).Text) - CDbl(txtCoord(2).Text) * CDbl(txtCoord(10).Text)
